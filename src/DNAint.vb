@@ -70,8 +70,8 @@ Public Class DNAint
         MkDir("C:\tmp\")
         ' The classifier and model are run from C:\tmp, so both must sit beside the executable.
         ' Copy fails if either is missing.
-        File.Copy(inputdir & "\svm_classify.exe", "C:\tmp\svm_classify.exe", True)
-        File.Copy(inputdir & "\DNA-MODEL.txt", "C:\tmp\DNA-MODEL.txt", True)
+        File.Copy(Path.Combine(inputdir, "svm_classify.exe"), "C:\tmp\svm_classify.exe", True)
+        File.Copy(Path.Combine(inputdir, "DNA-MODEL.txt"), "C:\tmp\DNA-MODEL.txt", True)
 
         ' Exactly one source is accepted: typed text or an uploaded file, not both and not
         ' neither.
