@@ -11,16 +11,12 @@ Module SvmClassify
         ' Header lines hold one value each, before a # comment: the kernel type first, then its
         ' parameters, the highest feature index, the number of training documents, the number of
         ' support vectors plus 1 and the threshold b. One support vector a line follows.
-        If Value(model(1)) <> 0 Then
-            Console.Error.WriteLine("svm_classify: only the linear kernel (type 0) is supported")
-            Return 1
-        End If
         Dim vectorCount = CInt(Value(model(9))) - 1
         Dim threshold = Value(model(10))
         Dim vectors = model.Skip(11).Take(vectorCount).Select(AddressOf Parse).ToList()
 
         Using output As New StreamWriter(args(2))
-            For Each example In File.ReadAllLines(args(0)).Where(Function(line) line.Trim() <> "").Select(AddressOf Parse)
+            For Each example In File.ReadAllLines(args(0)).Select(AddressOf Parse)
                 Dim score = vectors.Sum(Function(vector) vector.Weight * Dot(vector.Features, example.Features)) - threshold
                 output.WriteLine(score.ToString(CultureInfo.InvariantCulture))
             Next
