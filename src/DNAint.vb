@@ -109,7 +109,7 @@ Public Class DNAint
         While r.Peek <> -1
             line = r.ReadLine()
 
-            If line.Substring(0, 1) = ">" Then
+            If line.StartsWith(">") Then
                 elementlen = line.Length
                 If j <> 0 Then
                     w.WriteLine()

@@ -7,7 +7,7 @@
 Public Class SubmitTests
     Implements IDisposable
 
-    Private Const Input = ">first" & vbCrLf & "KKKKKKKKK" & vbCrLf & "GGGGGGGGG" & vbCrLf & ">sp|P2 acidic" & vbCrLf & "ADEDA" & vbCrLf
+    Private Const Input = ">first" & vbCrLf & "KKKKKKKKK" & vbCrLf & "GGGGGGGGG" & vbCrLf & vbCrLf & ">sp|P2 acidic" & vbCrLf & "ADEDA" & vbCrLf
     Private ReadOnly startFolder As String = Environment.CurrentDirectory
     Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     Private ReadOnly report As String = Path.Combine(folder, "report.txt")
