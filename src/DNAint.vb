@@ -237,7 +237,7 @@ Public Class DNAint
                     seqpattern = (Regex.Split(line, elemcount(j1)).Length - 1) * 100
                     proteinlen1 = line.Length
                     percent = seqpattern / proteinlen1
-                    compstr = compstr & Math.Round(percent, 3) & ","
+                    compstr = compstr & Math.Round(percent, 3).ToString(Globalization.CultureInfo.InvariantCulture) & ","
                 Next j1
                 temp3 = temp3 & (compstr)
                 ' Drops the trailing comma, leaving 21 comma-separated values.
@@ -323,10 +323,10 @@ Public Class DNAint
             inputwriter.Write("Interactive Residues        ")
             Dim m As Integer = 1
             While (svmscorereader.Peek() <> -1)
-                svmscorethreshold = svmscorereader.ReadLine()
+                svmscorethreshold = Double.Parse(svmscorereader.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                 ' A residue is shown when its score is at least the threshold chosen in ComboBox1.
                 ' Otherwise "-" is written, so the row keeps the sequence length.
-                If svmscorethreshold >= ComboBox1.Text Then
+                If svmscorethreshold >= Double.Parse(ComboBox1.Text, Globalization.CultureInfo.InvariantCulture) Then
                     inputwriter.Write(seqarr(m))
                 Else
                     inputwriter.Write("-")
@@ -346,7 +346,7 @@ Public Class DNAint
             svmscorereader2 = New StreamReader(svmscorefile1)
             inputwriter.Write("Probability Scores [0-9]    ")
             While (svmscorereader2.Peek() <> -1)
-                probabilitycore = svmscorereader2.ReadLine()
+                probabilitycore = Double.Parse(svmscorereader2.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                 ' Scores are clamped to [-1.5, 1.5] and mapped linearly onto 0..9, so each residue
                 ' gets one digit. For example, a score of 0.5 gives (2.0 × 9) / 3 = 6. Assigning
                 ' to an Integer rounds, so 1.0 gives 7.5, which becomes 8.

@@ -59,7 +59,14 @@ Public Class SubmitTests
             form.TextBox3.Text = Path.Combine(folder, "input.txt")
             form.TextBox2.Text = report
             form.ComboBox1.SelectedItem = "0.5"
-            Assert.Equal({"Success"}, Messages(form.Button3))
+            ' A culture whose decimal separator is a comma gives the same report.
+            Dim culture = CultureInfo.CurrentCulture
+            CultureInfo.CurrentCulture = New CultureInfo("de-DE")
+            Try
+                Assert.Equal({"Success"}, Messages(form.Button3))
+            Finally
+                CultureInfo.CurrentCulture = culture
+            End Try
         End Using
         Assert.Equal(Expected("0.5", "KKKKKKKKKGG-------"), File.ReadAllText(report))
     End Sub
