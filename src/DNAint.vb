@@ -59,15 +59,11 @@ Public Class DNAint
 
         inputdir = System.Windows.Forms.Application.StartupPath
 
-        ' The whole C:\tmp folder is wiped and recreated on every run, so anything else stored
-        ' there is lost.
-        If My.Computer.FileSystem.DirectoryExists("C:\tmp\") Then
-            My.Computer.FileSystem.DeleteDirectory("C:\tmp\", FileIO.DeleteDirectoryOption.DeleteAllContents)
-        Else
+        ' C:\tmp may hold other programs' files, so it is only made when missing and nothing in it
+        ' is deleted.
+        If Not My.Computer.FileSystem.DirectoryExists("C:\tmp\") Then
+            MkDir("C:\tmp\")
         End If
-
-
-        MkDir("C:\tmp\")
         ' The classifier and model are run from C:\tmp, so both must sit beside the executable.
         ' Copy fails if either is missing.
         File.Copy(Path.Combine(inputdir, "svm_classify.exe"), "C:\tmp\svm_classify.exe", True)
@@ -385,10 +381,11 @@ Public Class DNAint
         inputwriter.Dispose()
         File.Delete("C:\tmp\sfasta.txt")
 
-        ' The temporary folder and the copied classifier and model are removed after a successful
-        ' run.
+        ' The copied classifier and model are removed after a successful run. C:\tmp and anything
+        ' else in it stay.
         If My.Computer.FileSystem.DirectoryExists("C:\tmp\") Then
-            My.Computer.FileSystem.DeleteDirectory("C:\tmp\", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            File.Delete("C:\tmp\svm_classify.exe")
+            File.Delete("C:\tmp\DNA-MODEL.txt")
         Else
         End If
 

@@ -44,12 +44,16 @@ Public Class SubmitTests
 
     <Fact>
     Public Sub TypedSequencesAreScoredIntoTheReport()
+        ' Another program's file in C:\tmp, which Submit shares.
+        Dim otherFile = Path.Combine(Directory.CreateDirectory("C:\tmp\").FullName, "notes.txt")
+        File.WriteAllText(otherFile, "kept")
         Using form = FormTests.ShownOnSubmit()
             form.TextBox1.Text = Input
             form.TextBox2.Text = report
             Assert.Equal({"Success"}, Messages(form.Button3))
         End Using
         Assert.Equal(Expected("0.0", "KKKKKKKKKGGGG-----"), File.ReadAllText(report))
+        Assert.Equal("kept", File.ReadAllText(otherFile))
     End Sub
 
     <Fact>
