@@ -161,7 +161,7 @@ Public Class DNAint
             ' Splitting on an empty pattern gives a leading empty string, then one element per
             ' character. That is why seqarr(1) is the first residue and m starts at 1 below.
             Dim seqarr() As String = Regex.Split(temp1(1), "")
-            Dim proteinlength As Integer = (temp1(1)).Length
+            Dim proteinlength As Integer = temp1(1).Length
 
             svmpatternwriter = New StreamWriter("C:\tmp\pattern.txt")
             Dim x As String
@@ -207,7 +207,7 @@ Public Class DNAint
             Dim charindex As Integer
             y = 0
             For charindex = 0 To aminoarr.Length - 1
-                elemcount(y) = aminoarr(charindex.ToString())
+                elemcount(y) = aminoarr(charindex)
                 y = y + 1
             Next charindex
             Dim aminowriter As StreamWriter = New StreamWriter("C:\tmp\aminopat.txt")
@@ -351,7 +351,7 @@ Public Class DNAint
                 ElseIf probabilitycore > 1.5 Then
                     probthreshold = 9
                 Else
-                    probthreshold = ((Convert.ToDouble(probabilitycore) + 1.5) * 9) / 3
+                    probthreshold = ((probabilitycore + 1.5) * 9) / 3
                 End If
                 inputwriter.Write(probthreshold)
 
