@@ -53,7 +53,6 @@ Public Class DNAint
         Dim svmpatternwriter As StreamWriter
         Dim svmscorereader As StreamReader
         Dim svmscorefile As FileStream
-        Dim index As Integer
         Dim probthreshold As Integer
         Dim svmscorethreshold As Double
 
@@ -97,7 +96,6 @@ Public Class DNAint
         Dim w As StreamWriter = New StreamWriter("C:\tmp\sfasta.txt")
         Dim line As String = ""
         Dim j As Integer = 0
-        Dim tempstr As String
         Dim elementlen As Integer = 0
 
         ' Flattens the FASTA so each record becomes one line, "header ##sequence". A newline goes
@@ -176,10 +174,9 @@ Public Class DNAint
                 newtemp = newtemp & "X"
             Next j
 
-            tempstr = line1
             ' "header ##seq" split on "#" gives {"header ", "", "seq"}, so element 2 is the
             ' sequence.
-            newarr = tempstr.Split("#")
+            newarr = line1.Split("#")
 
             ' Eight X on each side give every residue a full 17-wide window: 8 left, itself, 8
             ' right. A 5-residue protein pads to 21 and yields windows at i = 0..4, one per
@@ -203,12 +200,9 @@ Public Class DNAint
             amino = "ACDEFGHIKLMNPQRSTVWYX"
             aminoarr = amino.ToCharArray()
             Dim elemcount(aminoarr.Length) As String
-            Dim y As Integer
             Dim charindex As Integer
-            y = 0
             For charindex = 0 To aminoarr.Length - 1
-                elemcount(y) = aminoarr(charindex)
-                y = y + 1
+                elemcount(charindex) = aminoarr(charindex)
             Next charindex
             Dim aminowriter As StreamWriter = New StreamWriter("C:\tmp\aminopat.txt")
             While aminoreader.Peek <> -1
@@ -245,7 +239,6 @@ Public Class DNAint
             End While
             aminowriter.Close()
             aminoreader.Close()
-            index = 1
             Dim svmscorereader1 As StreamReader = New StreamReader("C:\tmp\aminopat.txt")
             Dim svmscorewriter1 As StreamWriter = New StreamWriter("C:\tmp\svmpatt.txt")
             While svmscorereader1.Peek <> -1
@@ -254,8 +247,6 @@ Public Class DNAint
                     svmscorewriter1.WriteLine(line)
                 Else
                     Dim split1() As String
-                    Dim check As Integer
-                    check = ((Regex.Split(line, ",")).Length) - 1
                     split1 = line.Split(",")
                     ' The class label is a fixed 0 because the true class is unknown. Features are
                     ' written as "index:value" with indices starting at 1.
@@ -273,20 +264,13 @@ Public Class DNAint
 
             Dim replacereader As StreamReader = New StreamReader("C:\tmp\svmpatt.txt")
 
-            Dim line8 As String = ""
             Dim replacewriter As StreamWriter = New StreamWriter("C:\tmp\svmpat.txt")
 
             While replacereader.Peek <> -1
-                Dim flag As Integer
-                flag = 0
                 line = replacereader.ReadLine()
-                Dim line5 As String = ""
                 ' A zero rounds to "0", so this writes it as "0.000" like the other values.
-                line5 = line.Replace(":0 ", ":0.000 ")
-                line8 = line5
-                replacewriter.Write(line8)
+                replacewriter.Write(line.Replace(":0 ", ":0.000 "))
                 replacewriter.Write(vbCrLf)
-                flag = flag + 1
             End While
             replacewriter.Close()
             replacereader.Close()
