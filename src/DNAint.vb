@@ -47,14 +47,14 @@ Public Class DNAint
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim inputdir As String
-        Dim inputfilestream As FileStream
+        Dim reportfilestream As FileStream
         Dim inputwriter As StreamWriter
         Dim inputreader As StreamReader
         Dim svmpatternwriter As StreamWriter
         Dim svmscorereader As StreamReader
         Dim svmscorefile As FileStream
-        Dim probthreshold As Integer
-        Dim svmscorethreshold As Double
+        Dim probabilitydigit As Integer
+        Dim svmscore As Double
 
         inputdir = System.Windows.Forms.Application.StartupPath
 
@@ -128,8 +128,8 @@ Public Class DNAint
 
 
         ' FileMode.Create overwrites an existing report.
-        inputfilestream = New FileStream(TextBox2.Text, FileMode.Create, FileAccess.Write)
-        inputwriter = New StreamWriter(inputfilestream)
+        reportfilestream = New FileStream(TextBox2.Text, FileMode.Create, FileAccess.Write)
+        inputwriter = New StreamWriter(reportfilestream)
         inputwriter.Write("DNAint : Prediction of DNA Interacting Residues in a Protein Using Composition Profile of Patterns")
         inputwriter.WriteLine()
         inputwriter.WriteLine()
@@ -219,14 +219,14 @@ Public Class DNAint
                 End If
                 Dim compstr As String = ""
                 Dim seqpattern As Double
-                Dim proteinlen1 As Double
+                Dim windowlength As Double
                 Dim percent As Double
                 For j1 = 0 To 20
                     ' Counts one symbol in the window as a percentage of the window length. For
                     ' example, 3 "A" in 17 gives 300/17, stored as 17.647.
                     seqpattern = (Regex.Split(line, elemcount(j1)).Length - 1) * 100
-                    proteinlen1 = line.Length
-                    percent = seqpattern / proteinlen1
+                    windowlength = line.Length
+                    percent = seqpattern / windowlength
                     compstr = compstr & Math.Round(percent, 3).ToString(Globalization.CultureInfo.InvariantCulture) & ","
                 Next j1
                 temp3 = temp3 & (compstr)
@@ -239,28 +239,28 @@ Public Class DNAint
             End While
             aminowriter.Close()
             aminoreader.Close()
-            Dim svmscorereader1 As StreamReader = New StreamReader("C:\tmp\aminopat.txt")
-            Dim svmscorewriter1 As StreamWriter = New StreamWriter("C:\tmp\svmpatt.txt")
-            While svmscorereader1.Peek <> -1
-                line = svmscorereader1.ReadLine()
+            Dim compositionreader As StreamReader = New StreamReader("C:\tmp\aminopat.txt")
+            Dim svminputwriter As StreamWriter = New StreamWriter("C:\tmp\svmpatt.txt")
+            While compositionreader.Peek <> -1
+                line = compositionreader.ReadLine()
                 If line.Substring(0, 1) = ">" Then
-                    svmscorewriter1.WriteLine(line)
+                    svminputwriter.WriteLine(line)
                 Else
                     Dim split1() As String
                     split1 = line.Split(",")
                     ' The class label is a fixed 0 because the true class is unknown. Features are
                     ' written as "index:value" with indices starting at 1.
-                    svmscorewriter1.Write(0 & " ")
+                    svminputwriter.Write(0 & " ")
                     For i = 1 To split1.Length
-                        svmscorewriter1.Write(i & ":" & split1(i - 1) & " ")
+                        svminputwriter.Write(i & ":" & split1(i - 1) & " ")
                     Next i
-                    svmscorewriter1.WriteLine()
+                    svminputwriter.WriteLine()
                 End If
             End While
-            svmscorereader1.Close()
-            svmscorereader1.Dispose()
-            svmscorewriter1.Close()
-            svmscorewriter1.Dispose()
+            compositionreader.Close()
+            compositionreader.Dispose()
+            svminputwriter.Close()
+            svminputwriter.Dispose()
 
             Dim replacereader As StreamReader = New StreamReader("C:\tmp\svmpatt.txt")
 
@@ -303,10 +303,10 @@ Public Class DNAint
             inputwriter.Write("Interactive Residues        ")
             Dim m As Integer = 1
             While (svmscorereader.Peek() <> -1)
-                svmscorethreshold = Double.Parse(svmscorereader.ReadLine(), Globalization.CultureInfo.InvariantCulture)
+                svmscore = Double.Parse(svmscorereader.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                 ' A residue is shown when its score is at least the threshold chosen in ComboBox1.
                 ' Otherwise "-" is written, so the row keeps the sequence length.
-                If svmscorethreshold >= Double.Parse(ComboBox1.Text, Globalization.CultureInfo.InvariantCulture) Then
+                If svmscore >= Double.Parse(ComboBox1.Text, Globalization.CultureInfo.InvariantCulture) Then
                     inputwriter.Write(seqarr(m))
                 Else
                     inputwriter.Write("-")
@@ -320,24 +320,24 @@ Public Class DNAint
             svmscorereader.Dispose()
             Dim svmscorefile1 As FileStream
             Dim svmscorereader2 As StreamReader
-            Dim probabilitycore As Double
+            Dim probabilityscore As Double
             ' The score file is read a second time, from the start, for the probability row.
             svmscorefile1 = New FileStream("C:\tmp\svm-score.txt", FileMode.Open, FileAccess.Read)
             svmscorereader2 = New StreamReader(svmscorefile1)
             inputwriter.Write("Probability Scores [0-9]    ")
             While (svmscorereader2.Peek() <> -1)
-                probabilitycore = Double.Parse(svmscorereader2.ReadLine(), Globalization.CultureInfo.InvariantCulture)
+                probabilityscore = Double.Parse(svmscorereader2.ReadLine(), Globalization.CultureInfo.InvariantCulture)
                 ' Scores are clamped to [-1.5, 1.5] and mapped linearly onto 0..9, so each residue
                 ' gets one digit. For example, a score of 0.5 gives (2.0 × 9) / 3 = 6. Assigning
                 ' to an Integer rounds, so 1.0 gives 7.5, which becomes 8.
-                If probabilitycore < -1.5 Then
-                    probthreshold = 0
-                ElseIf probabilitycore > 1.5 Then
-                    probthreshold = 9
+                If probabilityscore < -1.5 Then
+                    probabilitydigit = 0
+                ElseIf probabilityscore > 1.5 Then
+                    probabilitydigit = 9
                 Else
-                    probthreshold = ((probabilitycore + 1.5) * 9) / 3
+                    probabilitydigit = ((probabilityscore + 1.5) * 9) / 3
                 End If
-                inputwriter.Write(probthreshold)
+                inputwriter.Write(probabilitydigit)
 
             End While
             inputwriter.WriteLine()
@@ -402,7 +402,7 @@ Public Class DNAint
 
     End Sub
 
-    Private Sub TabPage2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Submit.Click
+    Private Sub Submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Submit.Click
 
     End Sub
 
