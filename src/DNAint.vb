@@ -149,44 +149,44 @@ Public Class DNAint
         While inputreader.Peek <> -1
 
             line1 = inputreader.ReadLine()
-            ' temp1(0) is the header with its ">", and temp1(1) is the whole sequence.
-            Dim temp1() As String = Regex.Split(line1, " ##")
+            ' record(0) is the header with its ">", and record(1) is the whole sequence.
+            Dim record() As String = Regex.Split(line1, " ##")
 
-            Dim seqlen As Integer = temp1(0).Length
+            Dim seqlen As Integer = record(0).Length
 
-            seqname = temp1(0).Substring(1, seqlen - 1)
+            seqname = record(0).Substring(1, seqlen - 1)
 
             ' Splitting on an empty pattern gives a leading empty string, then one element per
             ' character. That is why seqarr(1) is the first residue and m starts at 1 below.
-            Dim seqarr() As String = Regex.Split(temp1(1), "")
-            Dim proteinlength As Integer = temp1(1).Length
+            Dim seqarr() As String = Regex.Split(record(1), "")
+            Dim proteinlength As Integer = record(1).Length
 
             svmpatternwriter = New StreamWriter("C:\tmp\pattern.txt")
-            Dim x As String
+            Dim window As String
             Dim patternwin As Integer = 8
-            Dim newtemp As String
+            Dim padding As String
             Dim len1, i, index2 As Integer
-            Dim newarr() As String
+            Dim pieces() As String
             Dim j1 As Integer = 0
-            newtemp = "X"
-            ' j is reused here, so newtemp ends as 8 "X" characters.
+            padding = "X"
+            ' j is reused here, so padding ends as 8 "X" characters.
             For j = 1 To patternwin - 1
-                newtemp = newtemp & "X"
+                padding = padding & "X"
             Next j
 
             ' "header ##seq" split on "#" gives {"header ", "", "seq"}, so element 2 is the
             ' sequence.
-            newarr = line1.Split("#")
+            pieces = line1.Split("#")
 
             ' Eight X on each side give every residue a full 17-wide window: 8 left, itself, 8
             ' right. A 5-residue protein pads to 21 and yields windows at i = 0..4, one per
             ' residue, in order.
-            newarr(2) = newtemp & newarr(2) & newtemp
-            len1 = Len(newarr(2))
+            pieces(2) = padding & pieces(2) & padding
+            len1 = Len(pieces(2))
             For i = 0 To len1 - 17 + 1
                 If (i < len1 - 17 + 1) Then
-                    x = newarr(2).Substring(i, 17)
-                    svmpatternwriter.Write(x)
+                    window = pieces(2).Substring(i, 17)
+                    svmpatternwriter.Write(window)
                     svmpatternwriter.WriteLine()
                 End If
             Next i
@@ -298,7 +298,7 @@ Public Class DNAint
             ' Each row label is padded to 28 characters, so the residue, prediction and score
             ' columns line up.
             inputwriter.Write("Protein Sequence            ")
-            inputwriter.Write(temp1(1))
+            inputwriter.Write(record(1))
             inputwriter.WriteLine()
             inputwriter.Write("Interactive Residues        ")
             Dim m As Integer = 1
